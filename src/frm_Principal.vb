@@ -465,6 +465,10 @@ Public Class frm_Principal
     Sub lanzarPrincipal()
         InitializeComponent()
 
+        Dim BDLocal As New OleDb.OleDbConnection("" & Application.StartupPath & "")
+        BDLocal.Open()
+        conexion = New ConexionBD(BDLocal)
+
         ' The colour key joins the assembly name and the full type name with no separator.
         com = New Colorear(BDCentral, DiscoEquipo, proceso, System.Reflection.Assembly.GetExecutingAssembly.GetName.Name & "" & Me.GetType.ToString)
 

@@ -1,0 +1,25 @@
+-- Central business database, one a business (e.g. MIVALIN.mdb).
+CREATE TABLE Dimensiones (Disco TEXT, Procesador TEXT, Ancho INTEGER, Alto INTEGER);
+CREATE TABLE ColoresFormulario (Disco TEXT, Procesador TEXT, Formulario TEXT, Indice INTEGER);
+CREATE TABLE Traducciones (Idioma TEXT, Texto TEXT, Traduccion TEXT);
+CREATE TABLE ConfRegional (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Clientes (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Productos (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Servicios (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Empleados (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Proveedores (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE PackServicios (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE PackSPA (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Marcas (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Talleres (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Tallas (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Colores (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Arreglos (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Secciones (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE FormasPago (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Temporadas (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Razas (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Genero (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Autor (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Editorial (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
+CREATE TABLE Lengua (Codigo INTEGER PRIMARY KEY, Nombre TEXT);
