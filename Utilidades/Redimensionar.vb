@@ -37,7 +37,7 @@ Public Class Redimensionar
     ''' <summary>Makes the form one step smaller and saves its new size for this workstation.</summary>
     Public Sub ReducirResolucion(ByVal formulario As Form)
         formulario.WindowState = FormWindowState.Normal
-        CambiarTamaño(formulario, 10, 10, 9, 9, True)
+        CambiarTamaño(formulario, formulario.Width, formulario.Height, formulario.Width * 0.9, formulario.Height * 0.9, True)
         Consulta(BD, "Delete from Dimensiones where Disco = ? and Procesador = ?", Disco, Procesador).ExecuteNonQuery()
         Consulta(BD, "Insert into Dimensiones values (?, ?, ?, ?)", Disco, Procesador, formulario.Width, formulario.Height).ExecuteNonQuery()
     End Sub
