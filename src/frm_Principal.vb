@@ -299,6 +299,8 @@ Public Class frm_Principal
         ' positions that have already moved.
         btSecciones.Location = btProveedores.Location
         btProveedores.Location = btServicios.Location
+        ' btServicios, visible in these layouts too, takes btnTemporadas's slot before it moves.
+        btServicios.Location = btnTemporadas.Location
 
         btnTemporadas.Location = btColores.Location
         btColores.Location = btMarcas.Location
@@ -340,14 +342,17 @@ Public Class frm_Principal
 
     ''' <summary>
     ''' Same ordered chain as situarBotonesPanaderia, limited to Formas Pago, Secciones and
-    ''' Proveedores. It is used for PELVENO, CYVIBEX, RALVONEX and ELNELIO.
+    ''' Proveedores, and btServicios takes the slot btFormasPago leaves. It is used for PELVENO,
+    ''' CYVIBEX, RALVONEX and ELNELIO.
     ''' </summary>
     Private Sub situarBotonesUniformes()
 
+        Dim sitioFormasPago As Point = btFormasPago.Location
         'SECCIONES EN EL SITIO DE ARREGLOS
         btFormasPago.Location = btSecciones.Location
         btSecciones.Location = btProveedores.Location
         btProveedores.Location = btServicios.Location
+        btServicios.Location = sitioFormasPago
 
     End Sub
 

@@ -42,12 +42,14 @@ Public Class MenuTests
         Assert.Equal(base("btSecciones").Location, ralvonex("btFormasPago").Location)
         Assert.Equal(base("btProveedores").Location, ralvonex("btSecciones").Location)
         Assert.Equal(base("btServicios").Location, ralvonex("btProveedores").Location)
+        Assert.Equal(base("btFormasPago").Location, ralvonex("btServicios").Location)
 
         Dim zallazo = Disposicion("ZALLAZO")
         Assert.Equal("Talleres/Servicios Compl.", zallazo("btTalleres").Text)
         Assert.False(zallazo("btTalleres").Visible)
         Assert.True(zallazo("btnTemporadas").Visible)
         Assert.Equal(base("btColores").Location, zallazo("btnTemporadas").Location)
+        Assert.Equal(base("btnTemporadas").Location, zallazo("btServicios").Location)
         Assert.Equal(base("btPackServicios").Location, zallazo("btMarcas").Location)
         Assert.Equal(base("btPackSpa").Location, zallazo("btTallas").Location)
 
