@@ -511,7 +511,7 @@ Public Class frm_Principal
                         BDCentral.Open()
 
                     Catch ex As Exception
-
+                        Throw
                     End Try
 
 
@@ -522,7 +522,7 @@ Public Class frm_Principal
             End Try
 
         Else
-
+            End
         End If
 
     End Sub
@@ -647,15 +647,18 @@ Public Class frm_Principal
         Dim conexion As New ConexionBD(BDLocal)
         Dim RegLocal As OleDb.OleDbDataReader
 
-        RegLocal = conexion.ConsultaBD("Select Disco,  Procesador from Registrom")
+        Try
+            RegLocal = conexion.ConsultaBD("Select Disco,  Procesador from Registrom")
 
-        If RegLocal.Read Then
-            disco = RegLocal.Item("Disco")
-            procesador = RegLocal.Item("Procesador")
+            If RegLocal.Read Then
+                disco = RegLocal.Item("Disco")
+                procesador = RegLocal.Item("Procesador")
 
-        End If
+            End If
 
-        BDLocal.Close()
+        Finally
+            BDLocal.Close()
+        End Try
 
     End Sub
 
