@@ -413,7 +413,7 @@ Public Class frm_Principal
         ' When the executable is missing, nothing happens and no message is shown.
         If System.IO.File.Exists(ProcesoIA) Then
 
-            Dim proceso_MostrarCarrito As String = "ProcesoIA"
+            Dim proceso_MostrarCarrito As String = IO.Path.GetFileNameWithoutExtension(ProcesoIA)
 
             Dim procesosIACerrar() As Process = System.Diagnostics.Process.GetProcessesByName(proceso_MostrarCarrito)
             For Each proce As Process In procesosIACerrar
