@@ -56,7 +56,19 @@ Public Class UtilidadesTests
         menu.Close()
         menu = AbrirMenu(BD)
         Assert.Equal("Clientes", Control(menu, "btClientes").Text)
+        ' Picking a language in the list and answering Yes keeps it for the next start.
+        Dim responder As New Timer With {.Interval = 100}
+        AddHandler responder.Tick, Sub()
+                                       responder.Stop()
+                                       Application.OpenForms.Cast(Of Form).Last.DialogResult = DialogResult.Yes
+                                   End Sub
+        responder.Start()
+        CType(Control(menu, "lbIdiomas"), ListBox).SelectedItem = "Francés"
         menu.Close()
+        Dim local As New OleDb.OleDbConnection(Application.StartupPath)
+        local.Open()
+        Assert.Equal("Francés", Ejecutar(local, "Select Idioma from Registrom"))
+        local.Close()
     End Sub
 
 End Class
