@@ -360,12 +360,12 @@ Public Class frm_Principal
 
 #Region "PRODUCTOS PRIVIMEX"
 
-    Private Sub btnTallas_Click(sender As Object, e As EventArgs) Handles btTallas.Click
+    Private Sub btTallas_Click(sender As Object, e As EventArgs) Handles btTallas.Click
         Dim principal As Tallas.frm_Principal = Tallas.frm_Principal.Instance(BDCentral, DiscoEquipo, proceso, reduccion, idiomaTrad)
         principal.Show()
     End Sub
 
-    Private Sub btnColores_Click(sender As Object, e As EventArgs) Handles btColores.Click
+    Private Sub btColores_Click(sender As Object, e As EventArgs) Handles btColores.Click
         Dim principal As Colores.frm_Principal = Colores.frm_Principal.Instance(BDCentral, DiscoEquipo, proceso, reduccion, idiomaTrad)
         principal.Show()
     End Sub
@@ -406,7 +406,7 @@ Public Class frm_Principal
 #Region "Llamada Ayudas"
 
 
-    Private Sub bt_ayuda_Click_1(sender As Object, e As EventArgs) Handles cmdAsistenteIA.Click
+    Private Sub cmdAsistenteIA_Click(sender As Object, e As EventArgs) Handles cmdAsistenteIA.Click
 
         Dim ProcesoIA = System.Windows.Forms.Application.StartupPath + "\..\..\..\Proyectos_VB\EstadisticasDLL\EstadisticasDLL.exe"
 
@@ -439,7 +439,7 @@ Public Class frm_Principal
         End If
 
     End Sub
-    Private Sub lblDll_Click(sender As Object, e As EventArgs) Handles ImagenTitulo.Click
+    Private Sub ImagenTitulo_Click(sender As Object, e As EventArgs) Handles ImagenTitulo.Click
 
         ' Clicking the title image reveals the executing assembly's name.
         lblDll.Text = System.Reflection.Assembly.GetExecutingAssembly.GetName.Name
