@@ -413,9 +413,9 @@ Public Class frm_Principal
         ' When the executable is missing, nothing happens and no message is shown.
         If System.IO.File.Exists(ProcesoIA) Then
 
-            Dim proceso_MostrarCarrito As String = IO.Path.GetFileNameWithoutExtension(ProcesoIA)
+            Dim nombreProcesoIA As String = IO.Path.GetFileNameWithoutExtension(ProcesoIA)
 
-            Dim procesosIACerrar() As Process = System.Diagnostics.Process.GetProcessesByName(proceso_MostrarCarrito)
+            Dim procesosIACerrar() As Process = System.Diagnostics.Process.GetProcessesByName(nombreProcesoIA)
             For Each proce As Process In procesosIACerrar
                 Try
                     proce.Kill()
@@ -502,9 +502,9 @@ Public Class frm_Principal
 
         If MiOpenFile.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                Dim fdbd As String = MiOpenFile.FileName
-                If fdbd.Length > 0 Then
-                    Dim connectionString As String = "" & fdbd
+                Dim ficheroBD As String = MiOpenFile.FileName
+                If ficheroBD.Length > 0 Then
+                    Dim connectionString As String = "" & ficheroBD
                     BDCentral = New OleDb.OleDbConnection(connectionString)
 
                     Try
