@@ -232,7 +232,7 @@ Public Class frm_Principal
             (HuecoEntidad.Contains("LIBRERIAS")) Then
             Dim principal As Productos.frm_PrincipalTextil = Productos.frm_PrincipalTextil.Instance(BDCentral, DiscoEquipo, proceso, reduccion, idiomaTrad)
             principal.Show()
-        ElseIf HuecoEntidad = "CYVIBEX" = True Then
+        ElseIf HuecoEntidad = "CYVIBEX" Then
             Dim principal As Productos.frm_PrincipalPanaderia = Productos.frm_PrincipalPanaderia.Instance(BDCentral, DiscoEquipo, proceso, reduccion, idiomaTrad)
             principal.Show()
         Else
@@ -434,7 +434,7 @@ Public Class frm_Principal
             Dim proceso As Process = New Process
             proceso.StartInfo.FileName = ProcesoIA
             proceso.StartInfo.Arguments = argumentos
-            Dim resultado = proceso.Start()
+            proceso.Start()
 
         End If
 
@@ -507,18 +507,13 @@ Public Class frm_Principal
                     Dim connectionString As String = "" & ficheroBD
                     BDCentral = New OleDb.OleDbConnection(connectionString)
 
-                    Try
-                        BDCentral.Open()
-
-                    Catch ex As Exception
-                        Throw
-                    End Try
+                    BDCentral.Open()
 
 
                 End If
 
             Catch ex As Exception
-                Dim mensajeError = MessageBox.Show("Error al Conectar a la BD " & ex.Message)
+                MessageBox.Show("Error al Conectar a la BD " & ex.Message)
             End Try
 
         Else
@@ -534,8 +529,7 @@ Public Class frm_Principal
     ''' </summary>
     Public Function obtenerNombreBD() As String 'Estes es para sacar el Hueco de la Empresa
 
-        Dim resultado As String = ""
-        resultado = Split(IO.Path.GetFileName(BDCentral.DataSource), ".")(0)
+        Dim resultado As String = Split(IO.Path.GetFileName(BDCentral.DataSource), ".")(0)
 
         If (LCase(BDCentral.ConnectionString).Contains("accdb")) Or (LCase(BDCentral.ConnectionString).Contains("provider")) Then resultado = BDCentral.Database
 
